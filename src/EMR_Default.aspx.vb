@@ -1,0 +1,11 @@
+Imports CylazaFx40.Sysatro.CAS.Core.Common
+Imports CylazaFx40.Sysatro.CAS.Core.Repositories
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+
+Partial Class EMR_Default
+    Inherits System.Web.UI.Page
+
+
+
+End Class
