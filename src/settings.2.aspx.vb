@@ -89,8 +89,9 @@ Partial Public Class EMR_Default
             chkSendMedReqToNS.Checked = oSettings.SendMedReqToNS
             ChkAllergyDisplay.Checked = oSettings.AllergyDisplay
             chkDynamicPage.Checked = oSettings.DynamicPageInSentencDisplay
-            chkphyopadvancebok.Checked = ohospSettings.physioadvancebookingonschedule
-            chkipautoscheduledefault.Checked = ohospSettings.physioipautoscheduledefault
+            chkphyopadvancebok.Checked = IIf(ohospSettings.physioadvancebookingonschedule = "Y", True, False)
+            chkautocrossvisitphysio.Checked = IIf(ohospSettings.physiocrossvisitautoconvert = "Y", True, False)
+            chkipautoscheduledefault.Checked = IIf(ohospSettings.physioipautoscheduledefault = "Y", True, False)
             hdnphysiotherapist.Value = ohospSettings.physiodocde
             TxtDischargehrs.Value = ohospSettings.DichargeHours
             ' These flags are strings compared exactly with "Y". Lower case, "N", empty or any
@@ -316,6 +317,34 @@ Partial Public Class EMR_Default
             _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Page methods behind the pick-lists: each returns the names that match the typed text, with
+    ''' their codes, for the page script to put in the box and its hidden field.
+    ''' </summary>
+    <WebMethod()>
+    Public Shared Function GetUsers(ByVal prefix As String) As List(Of Dictionary(Of String, String))
+        Return ToPickList(New SettingsBLL().SearchUsers(prefix))
+    End Function
+
+    <WebMethod()>
+    Public Shared Function GetDoctors(ByVal prefix As String) As List(Of Dictionary(Of String, String))
+        Return ToPickList(New SettingsBLL().SearchDoctors(prefix))
+    End Function
+
+    <WebMethod()>
+    Public Shared Function GetProcedures(ByVal prefix As String) As List(Of Dictionary(Of String, String))
+        Return ToPickList(New CareDeskBLL().SearchProcedures(prefix))
+    End Function
+
+    <WebMethod()>
+    Public Shared Function GetPhysiotherapists(ByVal prefix As String) As List(Of Dictionary(Of String, String))
+        Return ToPickList(New PhysiotherapyScheduleBLL().SearchPhysiotherapists(prefix))
+    End Function
+
+    Private Shared Function ToPickList(ByVal dt As DataTable) As List(Of Dictionary(Of String, String))
+        Return dt.AsEnumerable().Select(Function(r) New Dictionary(Of String, String) From {{"Name", r("Name").ToString()}, {"Code", r("Code").ToString()}}).ToList()
     End Function
 
 End Class

@@ -33,7 +33,7 @@ Partial Class EMR_Default
                     ' Once defaults are created the table is read again, so the form shows the
                     ' rows just inserted.
                     objVitalsBLL.CreateVitalRange()
-                    dt_VitalsRange = objVitalsBLL.GetVitalsRange(AgeGrpWise, GenderWise, "", "", "")
+                    dt_VitalsRange = objVitalsBLL.GetVitalsRange("", AgeGrpWise, GenderWise, "SETTINGS", "")
                 End If
             End If
             If dt_VitalsRange.Rows.Count > 0 Then

@@ -29,7 +29,7 @@ Partial Class EMR_Default
             ohosset.AlertOnInvestgationGiven = chkAlertInvestGiven.Checked
             ohosset.AlertOnMedicineGiven = chkAlertMedicineGiven.Checked
             ohosset.EnableInvgstRequest = chkEnableInvestRequest.Checked
-            ohosset.OutletforChartReqst = ddlChartRequestOutlet.SelectedValue
+            ohosset.OuCodeForChartReqst = ddlChartRequestOutlet.SelectedValue
             ohosset.OpVisitCounter = ddlOPCounter.SelectedValue
             ohosset.SendMedRequestToPharmacy = chkSendMedToPharm.Checked
             ohosset.EnableIpMedcRequest = chkIpMedRequisition.Checked
@@ -169,8 +169,8 @@ Partial Class EMR_Default
             odocset.PrevGenericAlert = IIf(chkPrevGenericalert.Checked = True, "Y", "N")
 
             ohosset.Pharmacywisemedicine = chkpharmacywisemedi.Checked
-            ohosset.ConsultReqToMRD = chkConsultReqMrd.Checked
-            ohosset.Docwisepatremarks = chkDDocwisepatRemarks.Checked
+            ohosset.ConsultReqToMRD = IIf(chkConsultReqMrd.Checked = True, "Y", "N")
+            ohosset.Docwisepatremarks = IIf(chkDDocwisepatRemarks.Checked = True, "Y", "N")
 
             ohosset.ShowAdmitDateInList = IIf(chkShowAdmitDate.Checked = True, "Y", "N")
             ohosset.HideInvgstPrescRates = IIf(chkShowOrHideRates.Checked = True, "Y", "N")
@@ -327,7 +327,7 @@ Partial Class EMR_Default
             End If
 
             If ChkEws.Checked = True Then
-                dicvitals.Add("NAC_EWS", 19)
+                dicvitals.Add("EWS", 19)
             End If
 
 

@@ -16,47 +16,6 @@ Partial Public Class EMR_Default
     ''' </summary>
     Protected Option1 As Global.System.Web.UI.WebControls.ListItem
     Protected Option2 As Global.System.Web.UI.WebControls.ListItem
-    Protected WithEvents txtHeightPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHeightPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkHR As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtHrMinVal As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHrMaxVal As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHrPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHrPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkBirthWeight As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtBirthWeightMinVal As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtBirthWeightMaxVal As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtBirthWeightPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtBirthWeightPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkWaistCircum As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtWaistCircumMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtWaistCircumMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtWaistCircumPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtWaistCircumPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkEws As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtEwsMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtEwsMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtEwsPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtEwsPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkHipCircum As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtHipCircumMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHipCircumMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHipCircumPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHipCircumPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkMidArmCiricum As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtMidArmCircumMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtMidArmCircumMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtMidArmCircumPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtMidArmCircumPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkHeadNeckCiricum As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtHeadNeckCircmMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHeadNeckCircmMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHeadNeckCircmPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtHeadNeckCircmPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents ChkSpo As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-    Protected WithEvents txtSpo2NorValMin As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtSpo2NorValMax As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents txtSpo2PanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
     Protected WithEvents txtSpo2PanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
     Protected WithEvents ChkCRT As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
     Protected WithEvents txtCrtMinValue As Global.System.Web.UI.HtmlControls.HtmlInputText
@@ -90,32 +49,11 @@ Partial Public Class EMR_Default
     Protected WithEvents txtAbdominalGirthPanicMax As Global.System.Web.UI.HtmlControls.HtmlInputText
     Protected WithEvents SpVitalMsg As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents SpSavevVitalMsg As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UpdatePanel2 As Global.System.Web.UI.UpdatePanel
-    Protected WithEvents btnSaveVital As Global.System.Web.UI.HtmlControls.HtmlInputSubmit
-    Protected WithEvents tab4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents hdnApacheSerialNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtArterialpH As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnArterialpH As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtSerumSodium As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnSerumSodium As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtSerumPotassium As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnSerumPotassium As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtHaematocrit As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnHaematocrit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtSerumCreatinineWith As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnSerumCreatinineWith As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtSerumCreatinineWithOut As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnSerumCreatinineWithOut As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    Protected WithEvents txtWBC As Global.System.Web.UI.HtmlControls.HtmlInputText
-    Protected WithEvents hdnWBC As Global.System.Web.UI.HtmlControls.HtmlInputHidden
     ''' <summary>
     ''' HtmlButton renders a button element and raises ServerClick in the same way as the input
     ''' buttons. Its inner markup becomes the button's content.
     ''' </summary>
     Protected WithEvents btnSaveApache As Global.System.Web.UI.HtmlControls.HtmlButton
-    Protected WithEvents UpdatePanel5 As Global.System.Web.UI.UpdatePanel
-    Protected WithEvents tab5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents btnSettingSave As Global.System.Web.UI.HtmlControls.HtmlInputButton
     ''' <summary>
     ''' Every posting control above must sit inside this form, and ASP.NET allows only one
     ''' server-side form per page.

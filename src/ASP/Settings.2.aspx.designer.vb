@@ -6,116 +6,6 @@ Namespace ASP
 Partial Public Class emr_settings_aspx
     Inherits Global.EMR_Default
 
-    '''<summary>
-    '''spSaveSettings control.
-    '''</summary>
-    Protected WithEvents spSaveSettings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''ChkPACS control.
-    '''</summary>
-    Protected WithEvents ChkPACS As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''txtResultlink control.
-    '''</summary>
-    Protected WithEvents txtResultlink As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtPacsUsername control.
-    '''</summary>
-    Protected WithEvents txtPacsUsername As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtPacsPassword control.
-    '''</summary>
-    Protected WithEvents txtPacsPassword As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''TxtCreatinine control.
-    '''</summary>
-    Protected WithEvents TxtCreatinine As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''hidCreatinine control.
-    '''</summary>
-    Protected WithEvents hidCreatinine As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''Txtbilirubin control.
-    '''</summary>
-    Protected WithEvents Txtbilirubin As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''hidbilirubin control.
-    '''</summary>
-    Protected WithEvents hidbilirubin As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''TxtINR control.
-    '''</summary>
-    Protected WithEvents TxtINR As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''hidINR control.
-    '''</summary>
-    Protected WithEvents hidINR As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''TxtSodium control.
-    '''</summary>
-    Protected WithEvents TxtSodium As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''hidSodium control.
-    '''</summary>
-    Protected WithEvents hidSodium As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''chkphyopadvancebok control.
-    '''</summary>
-    Protected WithEvents chkphyopadvancebok As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''chkautocrossvisitphysio control.
-    '''</summary>
-    Protected WithEvents chkautocrossvisitphysio As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''chkipautoscheduledefault control.
-    '''</summary>
-    Protected WithEvents chkipautoscheduledefault As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''txtphysiotherapist control.
-    '''</summary>
-    Protected WithEvents txtphysiotherapist As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''hdnphysiotherapist control.
-    '''</summary>
-    Protected WithEvents hdnphysiotherapist As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''UpdatePanel3 control.
-    '''</summary>
-    Protected WithEvents UpdatePanel3 As Global.System.Web.UI.UpdatePanel
-
-    '''<summary>
-    '''tab1 control.
-    '''</summary>
-    Protected WithEvents tab1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''txtAutoSrnLockIdleTime control.
-    '''</summary>
-    Protected WithEvents txtAutoSrnLockIdleTime As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''ddlFixPanel control.
-    '''</summary>
-    Protected WithEvents ddlFixPanel As Global.System.Web.UI.HtmlControls.HtmlSelect
-
     <DebuggerNonUserCode()>
     Private Function __BuildControlspSaveSettings() As HtmlGenericControl
         Dim ctrl As New HtmlGenericControl("span")
@@ -494,7 +384,6 @@ Partial Public Class emr_settings_aspx
         UpdatePanel3 = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control2))
         panel.ID = "UpdatePanel3"
-        CType(panel, IAttributeAccessor).SetAttribute("style", "width: 100%; background-color: ''")
         __BuildControl__control9(panel.Triggers)
         Return panel
     End Function

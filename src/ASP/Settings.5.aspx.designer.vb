@@ -5,9 +5,7 @@ Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 Imports System.Web.UI.WebControls
 
-Namespace ASP
-Partial Public Class emr_settings_aspx
-    Inherits Global.EMR_Default
+Partial Public Class EMR_Default
 
     '''<summary>
     '''UpdatePanel4 control.
@@ -89,6 +87,12 @@ Partial Public Class emr_settings_aspx
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents txtDoctorName As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+End Class
+
+Namespace ASP
+Partial Public Class emr_settings_aspx
+    Inherits Global.EMR_Default
 
     <DebuggerNonUserCode>
     Private Sub __BuildControl__control11(ByVal __ctrl As Control)
@@ -446,7 +450,6 @@ Partial Public Class emr_settings_aspx
         UpdatePanel4 = ctrl
         ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control11))
         ctrl.ID = "UpdatePanel4"
-        CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; background-color: ''")
         Return ctrl
     End Function
 

@@ -1,9 +1,7 @@
 Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 
-Namespace ASP
-Partial Public Class emr_settings_aspx
-    Inherits Global.EMR_Default
+Partial Public Class EMR_Default
 
     '''<summary>
     '''txtHrPanicMax control.
@@ -319,6 +317,12 @@ Partial Public Class emr_settings_aspx
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents txtSpo2PanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+End Class
+
+Namespace ASP
+Partial Public Class emr_settings_aspx
+    Inherits Global.EMR_Default
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtHrPanicMax() As HtmlInputText

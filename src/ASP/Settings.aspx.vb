@@ -387,9 +387,6 @@ Namespace ASP
             UpdatePanel1 = ctrl
             ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control33))
             ctrl.ID = "UpdatePanel1"
-            ' The style string contains a line break inside the attribute value. Browsers treat it
-            ' as whitespace.
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 90%;" & vbCrLf & "            background-color: ''")
             ' Triggers are attached while the panel is being built, before it is added to tab3.
             __BuildControl__control43(ctrl.Triggers)
             result = ctrl

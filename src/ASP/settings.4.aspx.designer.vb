@@ -5,9 +5,7 @@ Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 Imports System.Web.UI.WebControls
 
-Namespace ASP
-Partial Public Class emr_settings_aspx
-    Inherits Global.EMR_Default
+Partial Public Class EMR_Default
 
     '''<summary>
     '''chkSignificantNKA control.
@@ -170,6 +168,12 @@ Partial Public Class emr_settings_aspx
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents chkOpLastVisitEntry As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
+
+End Class
+
+Namespace ASP
+Partial Public Class emr_settings_aspx
+    Inherits Global.EMR_Default
 
     <DebuggerNonUserCode>
     Private Function __BuildControlchkSignificantNKA() As HtmlInputCheckBox

@@ -1,9 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Namespace ASP
-    Partial Public Class emr_settings_aspx
-        Inherits Global.EMR_Default
+Partial Public Class EMR_Default
 
         '''<summary>
         '''txtTempPanicMin control.
@@ -337,6 +335,12 @@ Namespace ASP
         '''To modify move field declaration from designer file to code-behind file.
         '''</remarks>
         Protected WithEvents txtHrPanicMin As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+End Class
+
+Namespace ASP
+    Partial Public Class emr_settings_aspx
+        Inherits Global.EMR_Default
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControltxtTempPanicMin() As Global.System.Web.UI.HtmlControls.HtmlInputText

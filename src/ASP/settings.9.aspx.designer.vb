@@ -4,9 +4,7 @@ Option Explicit On
 Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 
-Namespace ASP
-Partial Public Class emr_settings_aspx
-    Inherits Global.EMR_Default
+Partial Public Class EMR_Default
 
     '''<summary>
     '''UpdatePanel2 control.
@@ -99,11 +97,6 @@ Partial Public Class emr_settings_aspx
     Protected WithEvents hdnWBC As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
     '''<summary>
-    '''btnSaveApache control.
-    '''</summary>
-    Protected WithEvents btnSaveApache As Global.System.Web.UI.HtmlControls.HtmlButton
-
-    '''<summary>
     '''tab5 control.
     '''</summary>
     Protected WithEvents tab5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -118,10 +111,11 @@ Partial Public Class emr_settings_aspx
     '''</summary>
     Protected WithEvents btnSettingSave As Global.System.Web.UI.HtmlControls.HtmlInputButton
 
-    '''<summary>
-    '''Form1 control.
-    '''</summary>
-    Protected WithEvents Form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+End Class
+
+Namespace ASP
+Partial Public Class emr_settings_aspx
+    Inherits Global.EMR_Default
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control53() As AsyncPostBackTrigger
@@ -143,7 +137,6 @@ Partial Public Class emr_settings_aspx
         UpdatePanel2 = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control47))
         panel.ID = "UpdatePanel2"
-        DirectCast(panel, IAttributeAccessor).SetAttribute("style", "width: 99%; background-color: ''")
         __BuildControl__control52(panel.Triggers)
         Return panel
     End Function
@@ -414,7 +407,6 @@ Partial Public Class emr_settings_aspx
         UpdatePanel5 = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control54))
         panel.ID = "UpdatePanel5"
-        DirectCast(panel, IAttributeAccessor).SetAttribute("style", "width: 100%; background-color: ''")
         Return panel
     End Function
 
