@@ -12,7 +12,7 @@ fi
 pg_ctlcluster 15 main start 2>/dev/null || true
 su postgres -c "psql -tAc \"select 1 from pg_roles where rolname='emr'\"" | grep -q 1 || su postgres -c "psql -qc \"create role emr login password 'emr'\""
 su postgres -c "psql -tAc \"select 1 from pg_database where datname='emr'\"" | grep -q 1 || su postgres -c "createdb -O emr emr"
-PGPASSWORD=emr psql -qX -v ON_ERROR_STOP=1 -h 127.0.0.1 -U emr -d emr -f src/App_Data/schema.sql -f stubs/data.sql >/dev/null
+PGOPTIONS="-c client_min_messages=warning" PGPASSWORD=emr psql -qX -v ON_ERROR_STOP=1 -h 127.0.0.1 -U emr -d emr -f src/App_Data/schema.sql -f stubs/data.sql >/dev/null
 dotnet build src/App.vbproj -nologo -v q -clp:ErrorsOnly
 pkill -f fastcgi-mono-server4 || true
 MONO_IOMAP=all setsid nohup fastcgi-mono-server4 /applications=/:"$root" /socket=tcp:127.0.0.1:9000 >"$root/App_Data/fastcgi.log" 2>&1 < /dev/null &

@@ -100,11 +100,12 @@ Namespace Cylaza.Mediware.CAS.Domain
 
         ''' <summary>
         ''' The ranges row of the age group and gender ("" and "" = the general row): every range
-        ''' column, ag_code and VNC_gender. The first, fourth and fifth arguments are not used.
+        ''' column, ag_code (NULL for no age group, so the page leaves its list alone) and VNC_gender.
+        ''' The first, fourth and fifth arguments are not used.
         ''' </summary>
         Public Function GetVitalsRange(ByVal filter As String, ByVal ageGroupCode As String, ByVal gender As String, ByVal callFrom As String, ByVal extra As String) As DataTable
             Return Db.FillTable("SELECT " & String.Join(", ", RangeColumns.Values.Select(Function(c) c & " AS """ & c & """")) & ", " &
-                                "ag_code AS ""ag_code"", vnc_gender AS ""VNC_gender"" FROM vital_range " &
+                                "NULLIF(ag_code, '') AS ""ag_code"", vnc_gender AS ""VNC_gender"" FROM vital_range " &
                                 "WHERE ag_code = @ag_code AND vnc_gender = @gender",
                                 Db.Param("ag_code", ageGroupCode), Db.Param("gender", gender))
         End Function
