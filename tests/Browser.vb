@@ -28,15 +28,19 @@ Public Class Browser
 
     ''' <summary>
     ''' Posts the page's form back. changes sets fields (Nothing removes one, as an unticked box);
-    ''' target names the control whose server event runs (__doPostBack) or a submit button.
+    ''' target names the control whose server event runs (__doPostBack), or a submit or image button.
     ''' </summary>
     Public Function Post(ByVal target As String, ParamArray ByVal changes As String()) As String
         Dim fields As Dictionary(Of String, String) = FormFields()
         For i As Integer = 0 To changes.Length - 1 Step 2
             If changes(i + 1) Is Nothing Then fields.Remove(changes(i)) Else fields(changes(i)) = changes(i + 1)
         Next
-        If Regex.IsMatch(Html, "<input[^>]*type=""submit""[^>]*name=""" & target & """", RegexOptions.IgnoreCase) Then
+        Dim tag As String = Regex.Match(Html, "<input[^>]*\bname=""" & Regex.Escape(target) & """[^>]*>").Value
+        If tag.Contains("type=""submit""") Then
             fields(target) = "submit"
+        ElseIf tag.Contains("type=""image""") Then
+            fields(target & ".x") = "1"
+            fields(target & ".y") = "1"
         Else
             fields("__EVENTTARGET") = target
         End If
