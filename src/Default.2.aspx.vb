@@ -187,10 +187,10 @@ Partial Class EMR_Default
             If txtHeadNeckCircmPanicMax.Value <> String.Empty Then vitalSettings.HeadNeckCircmPanicMax = txtHeadNeckCircmPanicMax.Value
             If txtHeadNeckCircmPanicMin.Value <> String.Empty Then vitalSettings.HeadNeckCircmPanicMin = txtHeadNeckCircmPanicMin.Value
 
-            ' Favourites are saved and success is shown only after the range update returns True.
-            ' A False result shows the error and skips SaveVitalFavorites.
-            If oVitals.UpdateVitalsRange(vitalSettings) Then
-                SaveVitalFavorites()
+            ' Favourites are saved only after the range update returns True, and success is shown
+            ' only when both return True. A False range update shows the error and skips
+            ' SaveVitalFavorites.
+            If oVitals.UpdateVitalsRange(vitalSettings) AndAlso SaveVitalFavorites() Then
                 RunScript("ShowSuccess();", False)
             Else
                 RunScript("ShowError('Error','Items Cannot be saved.');", False)

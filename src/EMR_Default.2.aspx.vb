@@ -29,10 +29,14 @@ Partial Class EMR_Default
 
             End If
 
-            ' When opened with PageFrom "CA" or "DT", the page is embedded elsewhere. Visible =
-            ' False stops a tab from being rendered at all, while display "none" keeps its markup
-            ' so client script can still show it. tab4 (Apache II) is rendered only for "CA".
-            If Request.Item("PageFrom") = "CA" Or Request.Item("PageFrom") = "DT" Then
+            ' The user name is upper-cased before comparing, so "dsoft" or "Supervisor" also
+            ' get every tab.
+            Dim isAdmin As Boolean = (Session("UserName").ToString().ToUpper = "DSOFT") Or (Session("UserName").ToString().ToUpper = "SUPERVISOR")
+            ' When opened with PageFrom "CA" or "DT", the page is embedded elsewhere; only for
+            ' DSOFT or Supervisor, other users get their usual tab. Visible = False stops a tab
+            ' from being rendered at all, while display "none" keeps its markup so client script
+            ' can still show it. tab4 (Vitals) is rendered only for "CA".
+            If (Request.Item("PageFrom") = "CA" Or Request.Item("PageFrom") = "DT") And isAdmin Then
                 tab1.Visible = False
                 If Request.Item("PageFrom") = "CA" Then
                     tab4.Visible = True
@@ -54,10 +58,9 @@ Partial Class EMR_Default
                     RunScript("$('#tabGeneral,#DivRightCloseButton,#Title').hide();$('#tabDocMarking a').click();", True)
                 End If
             Else
-                ' The user name is upper-cased before comparing, so "dsoft" or "Supervisor" also
-                ' get every tab. Both names set hdnUser to "DSOFT", so client script sees a single
-                ' value for either.
-                If (Session("UserName").ToString().ToUpper = "DSOFT") Or (Session("UserName").ToString().ToUpper = "SUPERVISOR") Then
+                ' Both names set hdnUser to "DSOFT", so client script sees a single value for
+                ' either.
+                If isAdmin Then
                     tab1.Style("display") = "block"
                     tab3.Style("display") = "block"
                     tab4.Style("display") = "block"

@@ -28,8 +28,17 @@ Partial Class EMR_Default
             Dim OPIP As String = ""
             Dim chkDefault As Boolean = True
 
-            ' A repeater does not keep its data source across postbacks, so each row's name, code
-            ' and default tick are read back from its controls.
+            ' The new doctor's marking: "I" inpatient, "O" outpatient, and an empty value both.
+            If rdoIPDocMarking.Checked = True Then
+                OPIP = "I"
+            ElseIf rdoOPDocMarking.Checked = True Then
+                OPIP = "O"
+            ElseIf rdoBothDocMarking.Checked = True Then
+                OPIP = ""
+            End If
+
+            ' A repeater does not keep its data source across postbacks, so each row's name, code,
+            ' default tick and marking are read back from its controls.
             For i As Integer = 0 To rptDoctor.Items.Count - 1
 
                 lblD = rptDoctor.Items(i).FindControl("lblDOCNAME")
@@ -47,17 +56,8 @@ Partial Class EMR_Default
                 If chk.Checked = True Then
                     chkDefault = False
                 End If
-                ' "I" marks inpatient, "O" outpatient, and an empty value marks both.
-                If rdoIPDocMarking.Checked = True Then
-                    OPIP = "I"
-                ElseIf rdoOPDocMarking.Checked = True Then
-                    OPIP = "O"
-                ElseIf rdoBothDocMarking.Checked = True Then
-                    OPIP = ""
-                End If
-
                 ' Rows keep their position as serial number: with three rows they get 1, 2 and 3.
-                dtDoc.Rows.Add(lblD.Text, hidD.Value, i + 1, IIf(chk.Checked = True, "Y", "N"))
+                dtDoc.Rows.Add(lblD.Text, hidD.Value, i + 1, IIf(chk.Checked = True, "Y", "N"), hidOPIP.Value)
 
             Next
 

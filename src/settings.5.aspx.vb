@@ -45,7 +45,7 @@ Partial Class EMR_Default
                 ohosset.DefaultUnitOfTemp = "F"
             End If
 
-            lblTempUnit.InnerText = "C"
+            lblTempUnit.InnerText = ohosset.DefaultUnitOfTemp
 
             odocset.UserCode = Session("Usercode")
             odocset.DoCode = Session("Docode")
@@ -224,11 +224,11 @@ Partial Class EMR_Default
             odocset.ShowDischargeSummaryinTS = IIf(chkShowDSinTS.Checked = True, "Y", "N")
 
             blnStatus = objsetbll.SaveDoctorSettings(odocset)
-            blnStatus = objsetbll.SaveHospitalSettings(ohosset)
+            blnStatus = objsetbll.SaveHospitalSettings(ohosset) And blnStatus
 
 
             ViewDoctorFavourites()
-            SaveVitalFavorites()
+            blnStatus = SaveVitalFavorites() And blnStatus
 
             LoadVitalsRange("", "")
 

@@ -70,12 +70,15 @@ Public Class DoctorMarkingTests
         Dim b As Browser = Browser.SignedIn("DSOFT")
         PickUser(b, "RECEPTION1", "U004", "rdoOPDocMarking")
         AddDoctor(b, "Dr. Charles Mathew", "D003")
+        Assert.That(b.Field("rptDoctor$ctl01$rptOPIP"), [Is].EqualTo("O"), "the first doctor added")
+        AddDoctor(b, "Dr. Anil Kumar", "D001")
+        Assert.That({b.Field("rptDoctor$ctl01$rptOPIP"), b.Field("rptDoctor$ctl02$rptOPIP")}, [Is].EqualTo({"O", "O"}), "a listed doctor keeps its marking")
         b.Post("btSaveDoctorMarking")
         Assert.That(b.Html, Does.Contain("ShowSuccess();"))
         PickUser(b, "RECEPTION1", "U004", "rdoIPDocMarking")
         Assert.That(ListedDoctors(b), [Is].Empty)
         PickUser(b, "RECEPTION1", "U004", "rdoOPDocMarking")
-        Assert.That(ListedDoctors(b), [Is].EqualTo({"D003"}))
+        Assert.That(ListedDoctors(b), [Is].EqualTo({"D003", "D001"}))
     End Sub
 
 End Class

@@ -22,12 +22,14 @@ Public Class PageTests
     End Sub
 
     <Test>
-    Public Sub AnotherUserGetsOnlyTheDoctorWiseTab()
-        Dim b As Browser = Browser.SignedIn("NURSE1")
-        Assert.That(b.Html, Does.Contain("id=""tab2"""))
-        Assert.That(b.Html, Does.[Not].Contain("id=""tab1""").[And].[Not].Contain("id=""tab3""").[And].[Not].Contain("id=""tab4"""))
-        Assert.That(b.Html, Does.Contain("$('#tabGeneral,#tabDocMarking,#tabVitals,#tabApacheII').hide();$('#tabDoctor a').click();"))
-        Assert.That(b.Field("hdnUser"), [Is].EqualTo("USER"))
+    Public Sub AnotherUserGetsOnlyTheDoctorWiseTabEvenWithPageFrom()
+        For Each query As String In {"", "PageFrom=CA&from=Vitals"}
+            Dim b As Browser = Browser.SignedIn("NURSE1", query)
+            Assert.That(b.Html, Does.Contain("id=""tab2"""), query)
+            Assert.That(b.Html, Does.[Not].Contain("id=""tab1""").[And].[Not].Contain("id=""tab3""").[And].[Not].Contain("id=""tab4"""), query)
+            Assert.That(b.Html, Does.Contain("$('#tabGeneral,#tabDocMarking,#tabVitals,#tabApacheII').hide();$('#tabDoctor a').click();"), query)
+            Assert.That(b.Field("hdnUser"), [Is].EqualTo("USER"), query)
+        Next
     End Sub
 
     <Test>
