@@ -1,6 +1,6 @@
 Imports System.Data
 Imports System.Web
-Imports Cylaza.Sysatro.CAS.Domain
+Imports Cylaza.Mediware.CAS.Domain
 
 Partial Class EMR_Default
     Inherits System.Web.UI.Page
@@ -11,51 +11,51 @@ Partial Class EMR_Default
     ''' </summary>
     Private Sub GetApacheSetting()
         Dim settingsbal As New SettingsBLL
-        Dim aldt As New DataTable
+        Dim dtApache As DataTable
         Try
 
-            aldt = settingsbal.GetApacheSettings("")
+            dtApache = settingsbal.GetApacheSettings("")
 
             ' Only the first row is read, and any extra rows are ignored. If the table is empty,
             ' every field keeps its current value and nothing is cleared.
-            If aldt.Rows.Count > 0 Then
+            If dtApache.Rows.Count > 0 Then
                 ' Each test is filled as a pair. The text box gets the display name and the hidden
                 ' field gets the code. The pair is filled only when the code column is not DBNull,
                 ' so a missing code leaves both boxes as they were.
-                If IsDBNull(aldt.Rows(0)("ArterialpHCode")) = False Then
-                    txtArterialpH.Value = aldt.Rows(0)("ArterialpHName")
-                    hdnArterialpH.Value = aldt.Rows(0)("ArterialpHCode")
+                If IsDBNull(dtApache.Rows(0)("ArterialpHCode")) = False Then
+                    txtArterialpH.Value = dtApache.Rows(0)("ArterialpHName")
+                    hdnArterialpH.Value = dtApache.Rows(0)("ArterialpHCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("SerumSodiumCode")) = False Then
-                    txtSerumSodium.Value = aldt.Rows(0)("SerumSodiumName")
-                    hdnSerumSodium.Value = aldt.Rows(0)("SerumSodiumCode")
+                If IsDBNull(dtApache.Rows(0)("SerumSodiumCode")) = False Then
+                    txtSerumSodium.Value = dtApache.Rows(0)("SerumSodiumName")
+                    hdnSerumSodium.Value = dtApache.Rows(0)("SerumSodiumCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("SerumPotassiumCode")) = False Then
-                    txtSerumPotassium.Value = aldt.Rows(0)("SerumPotassiumName")
-                    hdnSerumPotassium.Value = aldt.Rows(0)("SerumPotassiumCode")
+                If IsDBNull(dtApache.Rows(0)("SerumPotassiumCode")) = False Then
+                    txtSerumPotassium.Value = dtApache.Rows(0)("SerumPotassiumName")
+                    hdnSerumPotassium.Value = dtApache.Rows(0)("SerumPotassiumCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("SerumCreatinineWithCode")) = False Then
-                    txtSerumCreatinineWith.Value = aldt.Rows(0)("SerumCreatinineWithName")
-                    hdnSerumCreatinineWith.Value = aldt.Rows(0)("SerumCreatinineWithCode")
+                If IsDBNull(dtApache.Rows(0)("SerumCreatinineWithCode")) = False Then
+                    txtSerumCreatinineWith.Value = dtApache.Rows(0)("SerumCreatinineWithName")
+                    hdnSerumCreatinineWith.Value = dtApache.Rows(0)("SerumCreatinineWithCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("SerumCreatinineWithOutCode")) = False Then
-                    txtSerumCreatinineWithOut.Value = aldt.Rows(0)("SerumCreatinineWithOutName")
-                    hdnSerumCreatinineWithOut.Value = aldt.Rows(0)("SerumCreatinineWithOutCode")
+                If IsDBNull(dtApache.Rows(0)("SerumCreatinineWithOutCode")) = False Then
+                    txtSerumCreatinineWithOut.Value = dtApache.Rows(0)("SerumCreatinineWithOutName")
+                    hdnSerumCreatinineWithOut.Value = dtApache.Rows(0)("SerumCreatinineWithOutCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("HaematocritCode")) = False Then
-                    txtHaematocrit.Value = aldt.Rows(0)("HaematocritName")
-                    hdnHaematocrit.Value = aldt.Rows(0)("HaematocritCode")
+                If IsDBNull(dtApache.Rows(0)("HaematocritCode")) = False Then
+                    txtHaematocrit.Value = dtApache.Rows(0)("HaematocritName")
+                    hdnHaematocrit.Value = dtApache.Rows(0)("HaematocritCode")
                 End If
-                If IsDBNull(aldt.Rows(0)("WBCCode")) = False Then
-                    txtWBC.Value = aldt.Rows(0)("WBCName")
-                    hdnWBC.Value = aldt.Rows(0)("WBCCode")
+                If IsDBNull(dtApache.Rows(0)("WBCCode")) = False Then
+                    txtWBC.Value = dtApache.Rows(0)("WBCName")
+                    hdnWBC.Value = dtApache.Rows(0)("WBCCode")
                 End If
 
                 ' The serial number is kept in a hidden input, so it posts back with the form.
                 ' Like the test codes, it is only set when the column is not DBNull. Otherwise the
                 ' hidden field keeps whatever value it already had.
-                If IsDBNull(aldt.Rows(0)("ApacheSlNo")) = False Then
-                    hdnApacheSerialNo.Value = aldt.Rows(0)("ApacheSlNo")
+                If IsDBNull(dtApache.Rows(0)("ApacheSlNo")) = False Then
+                    hdnApacheSerialNo.Value = dtApache.Rows(0)("ApacheSlNo")
                 End If
 
             End If
@@ -90,10 +90,10 @@ Partial Class EMR_Default
     ''' True.
     ''' </summary>
     Private Function LoadRadiologyType() As Boolean
-        Dim lobjRadBAl As New GraphicalRadiologyBLL
-        Dim DtResult As New DataTable
+        Dim oRadiologyBLL As New GraphicalRadiologyBLL
+        Dim DtResult As DataTable
         Try
-            DtResult = lobjRadBAl.GetRadiologyType("")
+            DtResult = oRadiologyBLL.GetRadiologyType("")
             If DtResult.Rows.Count > 0 Then
 
 

@@ -1,5 +1,5 @@
-Imports Cylaza.Sysatro.CAS.Domain
-Imports Cylaza.Sysatro.CAS.Core
+Imports Cylaza.Mediware.CAS.Domain
+Imports Cylaza.Mediware.CAS.Core
 Imports System.Web
 Imports System.Web.Script.Serialization
 Imports System.IO
@@ -23,11 +23,7 @@ Partial Class EMR_Default
     ''' </summary>
     Private Function LoadDoctorFavorites() As Boolean
         Dim objSettingsBLL As New SettingsBLL
-        Dim objsettingsdto As New HospitalSettingsDto
-        Dim getFavorite As New DoctorSettingsDto
-        Dim objCareDeskBLL As New CareDeskBLL
-        Dim favoriteData As New DataTable
-        Dim u As Integer = 0
+        Dim favoriteData As DataTable
         Try
             favoriteData = objSettingsBLL.LoadDoctorFavoritesVitals
 
@@ -99,7 +95,6 @@ Partial Class EMR_Default
                     If favorite("DVC_VITALNAME").ToString.Trim = "EWS" Then
                         Me.ChkEws.Checked = True
                     End If
-                    u = u + 1
                 Next
             End If
             Return True

@@ -21,10 +21,10 @@ Partial Class EMR_Default
             dtDoc.Columns.Add("SLNO")
             dtDoc.Columns.Add("DEFADOCTOR")
             dtDoc.Columns.Add("UserOpIp")
-            Dim lblD As New Label
-            Dim hidD As New HtmlInputHidden
-            Dim chk As New HtmlInputCheckBox
-            Dim hidOPIP As New HtmlInputHidden
+            Dim lblD As Label
+            Dim hidD As HtmlInputHidden
+            Dim chk As HtmlInputCheckBox
+            Dim hidOPIP As HtmlInputHidden
             Dim OPIP As String = ""
             Dim chkDefault As Boolean = True
 
@@ -43,7 +43,7 @@ Partial Class EMR_Default
 
                 lblD = rptDoctor.Items(i).FindControl("lblDOCNAME")
                 hidD = rptDoctor.Items(i).FindControl("rptDoctorCode")
-                chk = DirectCast(rptDoctor.Items(i).FindControl("chkDMaking"), System.Web.UI.HtmlControls.HtmlInputCheckBox)
+                chk = rptDoctor.Items(i).FindControl("chkDMaking")
                 hidOPIP = rptDoctor.Items(i).FindControl("rptOPIP")
                 ' Compares doctor codes, not names, so two doctors with the same name can both be
                 ' listed.
@@ -142,8 +142,8 @@ Partial Class EMR_Default
             ' the checks below refuse.
             Dim docCode As String = ""
             For i As Integer = 0 To rptDoctor.Items.Count - 1
-                Dim chk As System.Web.UI.HtmlControls.HtmlInputCheckBox = DirectCast(rptDoctor.Items(i).FindControl("chkDMaking"), System.Web.UI.HtmlControls.HtmlInputCheckBox)
-                Dim hid As System.Web.UI.HtmlControls.HtmlInputHidden = DirectCast(rptDoctor.Items(i).FindControl("rptDoctorCode"), System.Web.UI.HtmlControls.HtmlInputHidden)
+                Dim chk As HtmlInputCheckBox = rptDoctor.Items(i).FindControl("chkDMaking")
+                Dim hid As HtmlInputHidden = rptDoctor.Items(i).FindControl("rptDoctorCode")
                 If chk.Checked = True Then
                     docCode = hid.Value
                 End If
@@ -192,9 +192,9 @@ Partial Class EMR_Default
                 dtDoc.Columns.Add("SLNO")
                 dtDoc.Columns.Add("DEFADOCTOR")
                 dtDoc.Columns.Add("UserOpIp")
-                Dim lblD As New Label
-                Dim hidD As New HtmlInputHidden
-                Dim chk As New HtmlInputCheckBox
+                Dim lblD As Label
+                Dim hidD As HtmlInputHidden
+                Dim chk As HtmlInputCheckBox
                 Dim OPIP As String = ""
                 If rdoIPDocMarking.Checked = True Then
                     OPIP = "I"
@@ -208,7 +208,7 @@ Partial Class EMR_Default
 
                     lblD = rptDoctor.Items(i).FindControl("lblDOCNAME")
                     hidD = rptDoctor.Items(i).FindControl("rptDoctorCode")
-                    chk = DirectCast(rptDoctor.Items(i).FindControl("chkDMaking"), System.Web.UI.HtmlControls.HtmlInputCheckBox)
+                    chk = rptDoctor.Items(i).FindControl("chkDMaking")
 
                     ' Serial numbers keep their old positions, so deleting row 2 of 3 leaves 1 and
                     ' 3. Removing the default doctor leaves none ticked.

@@ -17,11 +17,11 @@ Partial Public Class EMR_Default
     ''' </summary>
     Private Function LoadSettings() As Boolean
         Dim oSettingsBal As New SettingsBLL()
-        Dim ohospSettings As New HospitalSettingsDto()
-        Dim oSettings As New DoctorSettingsDto()
+        Dim ohospSettings As HospitalSettingsDto
+        Dim oSettings As DoctorSettingsDto
         Dim oCaredeskBll As New CareDeskBLL()
         Dim ophysioSchedule As New PhysiotherapyScheduleBLL()
-        Dim dt As New DataTable()
+        Dim dt As DataTable
 
         Try
             ' Both settings objects are read before any control is touched, so a failed read
@@ -300,9 +300,7 @@ Partial Public Class EMR_Default
     Private Function ViewDoctorFavourites() As Boolean
         Try
             Dim oSettingsBal As New SettingsBLL()
-            Dim ohospSettings As New HospitalSettingsDto()
-            Dim oSettings As New DoctorSettingsDto()
-            oSettings = oSettingsBal.GetDoctorSettings(Session("DoCode"))
+            Dim oSettings As DoctorSettingsDto = oSettingsBal.GetDoctorSettings(Session("DoCode"))
 
             ' Same exact "Y" rule as in LoadSettings. Keep the two in step.
             If oSettings.ShowVitalsInRightPanel = "Y" Then

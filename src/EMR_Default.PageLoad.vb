@@ -8,9 +8,8 @@ Partial Class EMR_Default
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim DocDisc As New GenFunction
         Try
-            DocDisc.CheckSession()
+            _genFun.CheckSession()
             ' The lists are bound only on the first request. On postbacks the items and the chosen
             ' values come back from view state, and binding again would reset the selections.
             If Not IsPostBack Then
@@ -82,10 +81,9 @@ Partial Class EMR_Default
                 End If
             End If
 
-            Dim genfun As New GenFunction
             ' This runs on every request, postbacks included, after the tab choice above, so the
             ' doctor-marking checkbox style is applied again each time the page renders.
-            genfun.RunScript(Me, "CheckDoctorMarkingOPIPBothCheckBoxStyle()", True)
+            _genFun.RunScript(Me, "CheckDoctorMarkingOPIPBothCheckBoxStyle()", True)
 
         Catch ex As Exception
             Dim strMsg As String
@@ -100,10 +98,9 @@ Partial Class EMR_Default
     Private Sub LoadOutletForChartRequest()
         Try
             Dim oSettingsBLL As New Cylaza.Mediware.CAS.Domain.SettingsBLL
-            Dim dt As New DataTable
             ' An empty argument gives the chart-request outlet list. "M" gives the list for the
             ' medicine outlet dropdown below.
-            dt = oSettingsBLL.GetOutletForChart("")
+            Dim dt As DataTable = oSettingsBLL.GetOutletForChart("")
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
                 ddlChartRequestOutlet.DataSource = dt
                 ddlChartRequestOutlet.DataTextField = "OUC_DESC"
@@ -115,8 +112,7 @@ Partial Class EMR_Default
                 ddlChartRequestOutlet.DataBind()
 
             End If
-            Dim dtMed As New DataTable
-            dtMed = oSettingsBLL.GetOutletForChart("M")
+            Dim dtMed As DataTable = oSettingsBLL.GetOutletForChart("M")
             If dtMed.Rows.Count > 0 Then
                 cmbMedOutlet.DataSource = dtMed
                 cmbMedOutlet.DataTextField = "OUC_DESC"
@@ -137,8 +133,7 @@ Partial Class EMR_Default
     Private Sub LoadOPCounter()
         Try
             Dim oSettingsBLL As New Cylaza.Mediware.CAS.Domain.SettingsBLL
-            Dim dt As New DataTable
-            dt = oSettingsBLL.LoadOPCounter()
+            Dim dt As DataTable = oSettingsBLL.LoadOPCounter()
             ' The counter table uses lower-case column names, cnc_desc and cn_code, which must
             ' match the names used here.
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
@@ -161,8 +156,7 @@ Partial Class EMR_Default
     Private Sub LoadPharmacy()
         Try
             Dim oPharmacyBLL As New Cylaza.Mediware.CAS.Domain.PharmacyBLL
-            Dim dt As New DataTable
-            dt = oPharmacyBLL.GetPharmacy()
+            Dim dt As DataTable = oPharmacyBLL.GetPharmacy()
             ' One pharmacy table fills the OP, IP and ER default dropdowns, so all three offer the
             ' same choices. If no rows come back, all three stay empty.
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
@@ -191,8 +185,7 @@ Partial Class EMR_Default
     Private Sub LoadAgeGroupsList()
         Try
             Dim oSettingsBLL As New Cylaza.Mediware.CAS.Domain.SettingsBLL
-            Dim dt As New DataTable
-            dt = oSettingsBLL.getAgeGroupsList("")
+            Dim dt As DataTable = oSettingsBLL.getAgeGroupsList("")
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
                 ddl_agegroup.DataSource = dt
                 ddl_agegroup.DataTextField = "AGC_DESC"

@@ -19,7 +19,7 @@ Partial Class EMR_Default
 
         Dim blnStatus As Boolean
         Dim ohobll As New HospitalBLL
-        Dim ohodto As New HospitalDto
+        Dim ohodto As HospitalDto
         blnStatus = True
         Dim ocri As New Criteria
         Try
@@ -244,13 +244,7 @@ Partial Class EMR_Default
 
         Dim objSetBll As New SettingsBLL
         Dim blnStatus As Boolean = True
-        Dim VitalDetails As String = ""
-
-        Dim errDetails As String = ""
-
-        Dim ofile As String = ""
         Dim dicvitals As New Dictionary(Of String, Integer)
-        Dim lstvitalfav As New List(Of Dictionary(Of String, String))
 
         Try
 
@@ -347,7 +341,7 @@ Partial Class EMR_Default
     Private Function SaveDoctorMarking() As Boolean
         Dim objSetBll As New SettingsBLL
         Dim blnStatus As Boolean = True
-        Dim DoctorMarking As String = ""
+        Dim DefaultDoctorCode As String = ""
         Dim DoctorCode As String = ""
         Dim usType As String = ""
         Dim oDoctorMarking As New List(Of DoctorMarkingDto)
@@ -356,15 +350,15 @@ Partial Class EMR_Default
             If rptDoctor.Items.Count = 0 Then
                 blnStatus = False
             Else
-                For VitalCount As Integer = 0 To rptDoctor.Items.Count - 1
-                    If VitalCount <> 0 Then
+                For i As Integer = 0 To rptDoctor.Items.Count - 1
+                    If i <> 0 Then
                         DoctorCode = DoctorCode + ","
                     End If
-                    DoctorCode = DoctorCode + DirectCast(rptDoctor.Items(VitalCount).FindControl("rptDoctorCode"), HtmlInputHidden).Value
+                    DoctorCode = DoctorCode + DirectCast(rptDoctor.Items(i).FindControl("rptDoctorCode"), HtmlInputHidden).Value
 
-                    Dim chkDMken As HtmlInputCheckBox = DirectCast(rptDoctor.Items(VitalCount).FindControl("chkDMaking"), HtmlInputCheckBox)
-                    If chkDMken.Checked = True Then
-                        DoctorMarking = DirectCast(rptDoctor.Items(VitalCount).FindControl("rptDoctorCode"), HtmlInputHidden).Value
+                    Dim chk As HtmlInputCheckBox = rptDoctor.Items(i).FindControl("chkDMaking")
+                    If chk.Checked = True Then
+                        DefaultDoctorCode = DirectCast(rptDoctor.Items(i).FindControl("rptDoctorCode"), HtmlInputHidden).Value
                     End If
 
                 Next
@@ -375,18 +369,16 @@ Partial Class EMR_Default
                 ElseIf rdoBothDocMarking.Checked = True Then
                     usType = ""
                 End If
-                With rptDoctor
-                    For VitalCount As Integer = 0 To rptDoctor.Items.Count - 1
-                        Dim oDrMark As New DoctorMarkingDto
-                        oDrMark.slno = VitalCount
-                        oDrMark.DoCode = DirectCast(rptDoctor.Items(VitalCount).FindControl("rptDoctorCode"), HtmlInputHidden).Value
-                        oDrMark.usType = usType
-                        oDoctorMarking.Add(oDrMark)
-                    Next
-                End With
+                For i As Integer = 0 To rptDoctor.Items.Count - 1
+                    Dim oDrMark As New DoctorMarkingDto
+                    oDrMark.slno = i
+                    oDrMark.DoCode = DirectCast(rptDoctor.Items(i).FindControl("rptDoctorCode"), HtmlInputHidden).Value
+                    oDrMark.usType = usType
+                    oDoctorMarking.Add(oDrMark)
+                Next
 
 
-                blnStatus = objSetBll.SaveUsersDoctorMarking(hidUserCode.Value, DoctorCode, DoctorMarking, Session("HoCode"), usType, oDoctorMarking)
+                blnStatus = objSetBll.SaveUsersDoctorMarking(hidUserCode.Value, DoctorCode, DefaultDoctorCode, Session("HoCode"), usType, oDoctorMarking)
             End If
 
             Return blnStatus

@@ -4,8 +4,8 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 Imports System.Web.UI.WebControls.WebControl
 Imports System.Web.Configuration.WebConfigurationManager
-Imports CylazaFx40.Mediware.CAS.Core
-Imports CylazaFx40.Mediware.CAS.Domain
+Imports Cylaza.Mediware.CAS.Core
+Imports Cylaza.Mediware.CAS.Domain
 
 Partial Public Class EMR_Default
     Inherits System.Web.UI.Page

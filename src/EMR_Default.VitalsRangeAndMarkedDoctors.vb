@@ -6,7 +6,7 @@ Imports System.Web
 Imports Cylaza.Mediware.CAS.Domain
 Partial Class EMR_Default
     Inherits System.Web.UI.Page
-#Region "Settings Respiration"
+#Region "Vitals Range and Doctors Marking"
 #Region "Vitals Range"
     ''' <summary>
     ''' Loads the first vital range row for the given age group and gender into the normal and panic
@@ -16,8 +16,8 @@ Partial Class EMR_Default
     Private Function LoadVitalsRange(Optional AgeGrpWise As String = "", Optional GenderWise As String = "") As Boolean
 
         Dim objVitalsBLL As New VitalsBLL()
-        Dim dt_VitalsRange As New DataTable
-        Dim dt_Agregp As New DataTable
+        Dim dt_VitalsRange As DataTable
+        Dim dtExistingRanges As DataTable
 
         Try
             ' The fields are cleared before any lookup, so an empty result does not leave values
@@ -28,8 +28,8 @@ Partial Class EMR_Default
             ' empty or "B". A specific age group or gender that has no rows leaves the form as
             ' cleared above.
             If AgeGrpWise = "" AndAlso (GenderWise = "" Or GenderWise = "B") Then
-                dt_Agregp = objVitalsBLL.CheckVitalsRangedata(AgeGrpWise, GenderWise)
-                If dt_Agregp.Rows.Count = 0 Then
+                dtExistingRanges = objVitalsBLL.CheckVitalsRangedata(AgeGrpWise, GenderWise)
+                If dtExistingRanges.Rows.Count = 0 Then
                     ' Once defaults are created the table is read again, so the form shows the
                     ' rows just inserted.
                     objVitalsBLL.CreateVitalRange()
@@ -37,10 +37,9 @@ Partial Class EMR_Default
                 End If
             End If
             If dt_VitalsRange.Rows.Count > 0 Then
-                Dim dtVitalsSettingsEx As DataTable = New DataTable
                 ' Select with no filter returns every row. CopyToDataTable throws on an empty set,
                 ' which the row count check above guards against.
-                dtVitalsSettingsEx = dt_VitalsRange.Select.CopyToDataTable()
+                Dim dtVitalsSettingsEx As DataTable = dt_VitalsRange.Select.CopyToDataTable()
                 If dtVitalsSettingsEx.Rows.Count > 0 Then
 
                     ' Concatenating with "" turns a DBNull column into an empty string. Only the
@@ -220,7 +219,7 @@ Partial Class EMR_Default
     Private Function BindRptDoctor() As Boolean
 
         Dim objSettingsBLL As New SettingsBLL()
-        Dim dtSettingsEx As New DataTable
+        Dim dtMarkedDoctors As DataTable
         Dim UserType As String = ""
         Try
             ' When none of the three options is checked, UserType stays "", the same filter as
@@ -232,9 +231,9 @@ Partial Class EMR_Default
             ElseIf rdoBothDocMarking.Checked = True Then
                 UserType = ""
             End If
-            dtSettingsEx = objSettingsBLL.GetMarkedDoctors(hidUserCode.Value, Session("HoCode"), UserType, "SET")
-            If dtSettingsEx.Rows.Count > 0 Then
-                rptDoctor.DataSource = dtSettingsEx
+            dtMarkedDoctors = objSettingsBLL.GetMarkedDoctors(hidUserCode.Value, Session("HoCode"), UserType, "SET")
+            If dtMarkedDoctors.Rows.Count > 0 Then
+                rptDoctor.DataSource = dtMarkedDoctors
                 rptDoctor.DataBind()
             Else
                 ' Binding Nothing empties the repeater, so rows from an earlier filter are not

@@ -1,5 +1,3 @@
-Imports CylazaFx40.Sysatro.CAS.Core.Common
-Imports CylazaFx40.Sysatro.CAS.Core.Repositories
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 

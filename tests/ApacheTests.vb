@@ -14,7 +14,7 @@ Public Class ApacheTests
         b.Open("/EMR/Settings.aspx")
         Dim codes As String() = {"LAB01", "LAB02", "LAB03", "LAB04", "LAB05", "LAB05", "LAB06"}
         Dim changes As New List(Of String)
-        For i As Integer = 0 To 6
+        For i As Integer = 0 To SevenTests.Length - 1
             changes.AddRange({"hdn" & SevenTests(i), codes(i), "txt" & SevenTests(i), "typed " & i})
         Next
         b.Post("btnSaveApache", changes.ToArray())
@@ -39,9 +39,9 @@ Public Class ApacheTests
         TestDb.Execute("DELETE FROM apache_setting")
         Dim b As Browser = Browser.SignedIn("DSOFT")
         Dim names As String() = {"Arterial pH", "Serum Sodium", "Serum Potassium", "Haematocrit", " Serum Creatinine(With Acute Renal Failure)", " Serum Creatinine(Without Acute Renal Failure)", " W.B.C"}
-        For missing As Integer = 0 To 6
+        For missing As Integer = 0 To SevenTests.Length - 1
             Dim changes As New List(Of String)
-            For i As Integer = 0 To 6
+            For i As Integer = 0 To SevenTests.Length - 1
                 changes.AddRange({"hdn" & SevenTests(i), If(i < missing, "LAB01", "")})
             Next
             b.Post("btnSaveApache", changes.ToArray())
