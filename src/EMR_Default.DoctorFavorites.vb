@@ -8,12 +8,6 @@ Imports System.Data.OleDb
 Partial Class EMR_Default
     Inherits System.Web.UI.Page
 
-#Region "Variables"
-#End Region
-
-#Region "Controls"
-#End Region
-
 #Region "MethodsDoctOrderFavorites"
 
 

@@ -8,14 +8,6 @@ Imports System.Security.Cryptography
 Partial Class EMR_Default
     Inherits System.Web.UI.Page
 
-    'IP Settings
-
-    ' Prescription page Settings
-
-    '   Set Doctors Marking radio buttons
-
-    'username
-    'doctorname
     Protected WithEvents hidDoctorCode As System.Web.UI.HtmlControls.HtmlInputHidden
     'addbutton
     Protected WithEvents btnAddDoctor As System.Web.UI.HtmlControls.HtmlInputButton

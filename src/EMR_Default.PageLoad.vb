@@ -86,12 +86,10 @@ Partial Class EMR_Default
             _genFun.RunScript(Me, "CheckDoctorMarkingOPIPBothCheckBoxStyle()", True)
 
         Catch ex As Exception
-            Dim strMsg As String
             ' The log text names the failing method and the requested URL, for example "Method :
             ' Page_Load , Exception: ... Exception Path :
-            ' /ADTModule/EMR_Default.aspx?PageFrom=CA".
-            strMsg = "Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl
-            _genFun.AddToLogFile(strMsg, ex, "", "")
+            ' /EMR/Settings.aspx?PageFrom=CA".
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
     End Sub
 
@@ -124,9 +122,7 @@ Partial Class EMR_Default
                 cmbMedOutlet.Items.Insert(0, New ListItem("--Select--", 0))
             End If
         Catch ex As Exception
-            Dim strMsg As String
-            strMsg = "Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl
-            _genFun.AddToLogFile(strMsg, ex, "", "")
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
 
     End Sub
@@ -147,9 +143,7 @@ Partial Class EMR_Default
                 ddlOPCounter.DataBind()
             End If
         Catch ex As Exception
-            Dim strMsg As String
-            strMsg = "Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl
-            _genFun.AddToLogFile(strMsg, ex, "", "")
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
 
     End Sub
@@ -176,9 +170,7 @@ Partial Class EMR_Default
 
             End If
         Catch ex As Exception
-            Dim strMsg As String
-            strMsg = "Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl
-            _genFun.AddToLogFile(strMsg, ex, "", "")
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
 
     End Sub
@@ -198,9 +190,7 @@ Partial Class EMR_Default
             ddl_agegroup.Items.Insert(0, New ListItem("--Select--", 0))
 
         Catch ex As Exception
-            Dim strMsg As String
-            strMsg = "Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl
-            _genFun.AddToLogFile(strMsg, ex, "", "")
+            _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
 
     End Sub
